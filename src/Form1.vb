@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles Me.Load
         ndecimalplaces = 12 'setto il numero massimo di cifre dopo la virgola
         NumericUpDownFROM.DecimalPlaces = ndecimalplaces 'imposto le caselle di testo col numero dato blle cifre dopo la virgola
         NumericUpDownTO.DecimalPlaces = ndecimalplaces

@@ -4,5 +4,5 @@ Module variabili
     ''' </summary>
     Public ndecimalplaces As Integer
     Public selettore1 As Integer
-    Dim autore As String = "UnitConverter 1.04 by Sample Author (http://www.author.example)"
+    Public autore As String = "UnitConverter 1.04 by Sample Author (http://www.author.example)"
 End Module
