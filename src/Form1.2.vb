@@ -710,7 +710,7 @@ Partial Public Class Form1
             If RadioButton160.Checked And RadioButton163.Checked = True Then c = 0.0024884D
             If RadioButton160.Checked And RadioButton168.Checked = True Then c = 1
             If RadioButton160.Checked And RadioButton169.Checked = True Then c = 0.0734824209149071D
-            If RadioButton160.Checked And RadioButton167.Checked = True Then c = 0.0734824209149071D
+            If RadioButton160.Checked And RadioButton167.Checked = True Then c = 0.00253746182437428D
             If RadioButton160.Checked And RadioButton166.Checked = True Then c = 0.24884D
             If RadioButton160.Checked And RadioButton165.Checked = True Then c = 25.3753168855378D
             If RadioButton160.Checked And RadioButton164.Checked = True Then c = 1.8664534912D

@@ -446,7 +446,12 @@ Partial Public Class Form1
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
     Private Sub RadioButton195_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton195.CheckedChanged
-
+        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
+    End Sub
+    Private Sub RadioButton200_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton200.CheckedChanged
+        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
 
