@@ -152,7 +152,7 @@ Partial Public Class Form1
             If RadioButton10.Checked And RadioButton21.Checked = True Then c = 0.1335264712D
             If RadioButton10.Checked And RadioButton16.Checked = True Then c = 0.06242796058D
             If RadioButton10.Checked And RadioButton15.Checked = True Then c = 0.000036127292D
-            If RadioButton10.Checked And RadioButton14.Checked = True Then c = 0.00075247998D
+            If RadioButton10.Checked And RadioButton14.Checked = True Then c = 0.001441768762D
             If RadioButton11.Checked And RadioButton24.Checked = True Then c = 0.000000001D
             If RadioButton11.Checked And RadioButton13.Checked = True Then c = 0.001D
             If RadioButton11.Checked And RadioButton22.Checked = True Then c = 0.000001D

@@ -158,12 +158,11 @@ Partial Public Class Form1
     ''' within a group runs this for both buttons. TO is set from FROM first, then FROM is
     ''' recomputed from the new TO. FROM therefore ends up as TO / constant(), which need not equal
     ''' the typed value exactly when the product or quotient is not exact. The order matters:
-    ''' swapping the lines would derive FROM from the old TO. Assigning a Value outside a control's
-    ''' Minimum to Maximum throws ArgumentOutOfRangeException, and the division relies on constant()
-    ''' not returning zero.
+    ''' swapping the lines would derive FROM from the old TO. bounded() keeps TO inside its Minimum
+    ''' to Maximum, and the division relies on constant() not returning zero.
     ''' </summary>
     Private Sub RadioButton12_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton12.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
@@ -172,77 +171,77 @@ Partial Public Class Form1
     ''' this shape in this file.
     ''' </summary>
     Private Sub RadioButton20_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton20.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton10_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton10.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton11_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton11.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton9_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton9.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton17_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton17.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton18_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton18.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton19_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton19.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton24_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton24.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton13_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton13.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton22_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton22.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton23_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton23.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton21_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton21.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton16_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton16.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton15_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton15.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton14_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton14.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
     ''' <summary>
@@ -253,82 +252,82 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton32_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton32.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton25_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton25.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton30_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton30.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton31_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton31.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton29_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton29.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton28_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton28.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton27_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton27.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton26_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton26.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton40_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton40.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton33_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton33.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton38_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton38.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton39_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton39.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton37_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton37.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton36_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton36.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton35_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton35.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton34_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton34.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
@@ -352,282 +351,282 @@ Partial Public Class Form1
     End Sub
 
     Private Sub RadioButton56_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton56.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton49_CheckedChanged(sender As Object, e As EventArgs)
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton54_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton54.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton55_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton55.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton53_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton53.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton52_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton52.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton48_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton48.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton41_CheckedChanged(sender As Object, e As EventArgs)
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton46_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton46.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton47_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton47.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton45_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton45.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton44_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton44.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton60_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton60.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton58_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton58.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton59_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton59.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton57_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton57.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton51_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton51.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton61_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton61.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton62_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton62.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton63_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton63.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton50_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton50.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton43_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton43.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton49_CheckedChanged_1(sender As Object, e As EventArgs) Handles RadioButton49.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton42_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton42.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton41_CheckedChanged_1(sender As Object, e As EventArgs) Handles RadioButton41.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton64_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton64.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton65_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton65.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton66_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton66.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton74_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton74.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton72_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton72.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton73_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton73.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton71_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton71.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton75_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton75.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton76_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton76.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton77_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton77.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton68_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton68.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton70_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton70.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton69_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton69.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton67_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton67.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton79_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton79.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton80_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton80.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton81_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton81.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton94_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton94.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton92_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton92.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton93_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton93.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton91_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton91.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton85_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton85.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton87_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton87.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton86_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton86.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton84_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton84.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton96_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton96.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton90_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton90.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton95_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton95.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton89_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton89.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton82_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton82.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
     Private Sub RadioButton88_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton88.CheckedChanged
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 End Class

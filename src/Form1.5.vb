@@ -13,17 +13,17 @@ Partial Public Class Form1
 
         ' The target is computed first so the source can be derived back from it. With source 2
         ' and factor 3, the target becomes 6 and the source becomes 6 / 3 = 2.
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
-        ' The factor must be nonzero, and both results must lie within each control's Minimum and
-        ' Maximum, or assigning Value throws.
+        ' The factor must be nonzero, and the result must lie within FROM's Minimum and Maximum,
+        ' or assigning Value throws.
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
     End Sub
 
     Private Sub RadioButton217_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton217.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -31,7 +31,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton215_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton215.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -39,7 +39,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton219_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton219.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -47,7 +47,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton221_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton221.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -55,7 +55,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton212_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton212.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -63,7 +63,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton214_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton214.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -71,7 +71,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton213_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton213.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -79,7 +79,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton211_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton211.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -87,7 +87,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton220_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton220.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -95,7 +95,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton222_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton222.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 
@@ -103,7 +103,7 @@ Partial Public Class Form1
 
     Private Sub RadioButton8_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton8.CheckedChanged
 
-        NumericUpDownTO.Value = NumericUpDownFROM.Value * constant()
+        NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
 
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
 

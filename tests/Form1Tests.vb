@@ -90,4 +90,29 @@ Public Class Form1Tests
         Form.NumericUpDownFROM.Value = 1
         Assert.Equal(0.00253746182437428D, Form.NumericUpDownTO.Value)
     End Sub
+
+    <Fact>
+    Public Sub DensityKgPerCubicMetreToTonPerYard()
+        Form.TabControl1.SelectedTab = Form.Density
+        Form.RadioButton10.Checked = True 'from kg/m³
+        Form.RadioButton14.Checked = True 'to ton/yard
+        Form.NumericUpDownFROM.Value = 1000
+        Assert.Equal(1.441768762D, Form.NumericUpDownTO.Value)
+    End Sub
+
+    <Fact>
+    Public Sub EnergyResultPastTheOtherBoxStopsAtItsMaximum()
+        Form.TabControl1.SelectedTab = Form.Energy
+        Form.RadioButton26.Checked = True 'from therm
+        Form.RadioButton34.Checked = True 'to therm
+        Form.NumericUpDownFROM.Value = 100000
+        Form.RadioButton35.Checked = True 'to MeV
+        Assert.Equal(Form.NumericUpDownTO.Maximum, Form.NumericUpDownTO.Value)
+        Form.NumericUpDownFROM.Value = 1000000000 'past Decimal's range once converted
+        Assert.Equal(Form.NumericUpDownTO.Maximum, Form.NumericUpDownTO.Value)
+        Form.RadioButton27.Checked = True 'from MeV
+        Form.RadioButton34.Checked = True 'to therm
+        Form.NumericUpDownTO.Value = -100000
+        Assert.Equal(Form.NumericUpDownFROM.Minimum, Form.NumericUpDownFROM.Value)
+    End Sub
 End Class
