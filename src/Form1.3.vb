@@ -24,58 +24,58 @@ Partial Public Class Form1
                 d = ((NumericUpDownFROM.Value * 9) / 5) + 32
             End If
             If RadioButton204.Checked And RadioButton206.Checked = True Then
-                ' The addition runs in Double and CDec converts back, so binary rounding can show
-                ' in the last digits, which the Decimal-only lines do not have. Example: 25 gives
-                ' 298.15.
-                d = CDec(CDbl(NumericUpDownFROM.Value) + 273.15)
+                ' 273.15 is a Double, so the addition runs in Double and the result is converted
+                ' back to Decimal. Binary rounding can show in the last digits, which the
+                ' Decimal-only lines do not have. Example: 25 gives 298.15.
+                d = NumericUpDownFROM.Value + 273.15
             End If
             If RadioButton204.Checked And RadioButton205.Checked = True Then
                 ' 0 gives 491.67 and 100 gives 671.67.
-                d = CDec(CDbl(NumericUpDownFROM.Value) * 1.8 + 491.67)
+                d = NumericUpDownFROM.Value * 1.8 + 491.67
             End If
             If RadioButton203.Checked And RadioButton207.Checked = True Then
-                ' The subtraction happens in Decimal before CDbl, and only the division runs in
-                ' Double. 212 gives 180 / 1.8 = 100.
-                d = CDec(CDbl(NumericUpDownFROM.Value - 32) / 1.8)
+                ' The subtraction happens in Decimal, and only the division by the Double 1.8 runs
+                ' in Double. 212 gives 180 / 1.8 = 100.
+                d = (NumericUpDownFROM.Value - 32) / 1.8
             End If
             If RadioButton203.Checked And RadioButton208.Checked = True Then
                 d = NumericUpDownFROM.Value
             End If
             If RadioButton203.Checked And RadioButton206.Checked = True Then
                 ' 32 gives 491.67 / 1.8 = 273.15.
-                d = CDec((CDbl(NumericUpDownFROM.Value) + 459.67) / 1.8)
+                d = (NumericUpDownFROM.Value + 459.67) / 1.8
             End If
             If RadioButton203.Checked And RadioButton205.Checked = True Then
                 ' 32 gives 491.67.
-                d = CDec(CDbl(NumericUpDownFROM.Value) + 459.67)
+                d = NumericUpDownFROM.Value + 459.67
             End If
             If RadioButton202.Checked And RadioButton207.Checked = True Then
                 ' 300 gives 26.85.
-                d = CDec(CDbl(NumericUpDownFROM.Value) - 273.15)
+                d = NumericUpDownFROM.Value - 273.15
             End If
             If RadioButton202.Checked And RadioButton208.Checked = True Then
                 ' The multiplication by 9/5 stays in Decimal, and only the subtraction runs in
                 ' Double. 300 gives 540 - 459.67 = 80.33.
-                d = CDec((CDbl((NumericUpDownFROM.Value * 9) / 5)) - 459.67)
+                d = ((NumericUpDownFROM.Value * 9) / 5) - 459.67
             End If
             If RadioButton202.Checked And RadioButton206.Checked = True Then
                 d = NumericUpDownFROM.Value
             End If
             If RadioButton202.Checked And RadioButton205.Checked = True Then
                 ' 300 gives 540.
-                d = CDec((CDbl(NumericUpDownFROM.Value) * 1.8))
+                d = NumericUpDownFROM.Value * 1.8
             End If
             If RadioButton201.Checked And RadioButton207.Checked = True Then
                 ' 671.67 gives 180 / 1.8 = 100.
-                d = CDec((CDbl(NumericUpDownFROM.Value) - 491.67) / 1.8)
+                d = (NumericUpDownFROM.Value - 491.67) / 1.8
             End If
             If RadioButton201.Checked And RadioButton208.Checked = True Then
                 ' 671.67 gives 212.
-                d = CDec(CDbl(NumericUpDownFROM.Value) - 459.67)
+                d = NumericUpDownFROM.Value - 459.67
             End If
             If RadioButton201.Checked And RadioButton206.Checked = True Then
                 ' 540 gives 300.
-                d = CDec(CDbl(NumericUpDownFROM.Value) / 1.8)
+                d = NumericUpDownFROM.Value / 1.8
             End If
             If RadioButton201.Checked And RadioButton205.Checked = True Then
                 d = NumericUpDownFROM.Value
@@ -96,15 +96,15 @@ Partial Public Class Form1
         End If
         If RadioButton204.Checked And RadioButton208.Checked = True Then
             ' Target Fahrenheit back to source Celsius: 212 gives 100.
-            d = CDec(CDbl(NumericUpDownTO.Value - 32) / 1.8)
+            d = (NumericUpDownTO.Value - 32) / 1.8
         End If
         If RadioButton204.Checked And RadioButton206.Checked = True Then
             ' 298.15 gives 25.
-            d = CDec(CDbl(NumericUpDownTO.Value) - 273.15)
+            d = NumericUpDownTO.Value - 273.15
         End If
         If RadioButton204.Checked And RadioButton205.Checked = True Then
             ' 491.67 gives 0.
-            d = CDec((CDbl(NumericUpDownTO.Value) - 491.67) / 1.8)
+            d = (NumericUpDownTO.Value - 491.67) / 1.8
         End If
         If RadioButton203.Checked And RadioButton207.Checked = True Then
             ' All Decimal, so 100 gives exactly 212.
@@ -115,38 +115,38 @@ Partial Public Class Form1
         End If
         If RadioButton203.Checked And RadioButton206.Checked = True Then
             ' 300 gives 540 - 459.67 = 80.33.
-            d = CDec(CDbl(NumericUpDownTO.Value * 9 / 5) - 459.67)
+            d = (NumericUpDownTO.Value * 9 / 5) - 459.67
         End If
         If RadioButton203.Checked And RadioButton205.Checked = True Then
             ' 491.67 gives 32.
-            d = CDec(CDbl(NumericUpDownTO.Value) - 459.67)
+            d = NumericUpDownTO.Value - 459.67
         End If
         If RadioButton202.Checked And RadioButton207.Checked = True Then
             ' 26.85 gives 300.
-            d = CDec(CDbl(NumericUpDownTO.Value) + 273.15)
+            d = NumericUpDownTO.Value + 273.15
         End If
         If RadioButton202.Checked And RadioButton208.Checked = True Then
             ' 32 gives 491.67 / 1.8 = 273.15.
-            d = CDec((CDbl(NumericUpDownTO.Value) + 459.67) / 1.8)
+            d = (NumericUpDownTO.Value + 459.67) / 1.8
         End If
         If RadioButton202.Checked And RadioButton206.Checked = True Then
             d = NumericUpDownTO.Value
         End If
         If RadioButton202.Checked And RadioButton205.Checked = True Then
             ' 540 gives 300.
-            d = CDec(CDbl(NumericUpDownTO.Value) / 1.8)
+            d = NumericUpDownTO.Value / 1.8
         End If
         If RadioButton201.Checked And RadioButton207.Checked = True Then
             ' 100 gives 180 + 491.67 = 671.67.
-            d = CDec((CDbl(NumericUpDownTO.Value) * 1.8) + 491.67)
+            d = (NumericUpDownTO.Value * 1.8) + 491.67
         End If
         If RadioButton201.Checked And RadioButton208.Checked = True Then
             ' 212 gives 671.67.
-            d = CDec(CDbl(NumericUpDownTO.Value) + 459.67)
+            d = NumericUpDownTO.Value + 459.67
         End If
         If RadioButton201.Checked And RadioButton206.Checked = True Then
             ' 300 gives 540.
-            d = CDec(CDbl(NumericUpDownTO.Value) * 1.8)
+            d = NumericUpDownTO.Value * 1.8
         End If
         If RadioButton201.Checked And RadioButton205.Checked = True Then
             d = NumericUpDownTO.Value
