@@ -18,7 +18,7 @@ Partial Public Class Form1
         ' are separate If statements rather than ElseIf, so every tab condition is evaluated on
         ' each call. SelectedTab is used with no check, so with no page selected this comparison
         ' throws NullReferenceException.
-        If TabControl1.SelectedTab.Name = [Angle].Name Then
+        If TabControl1.SelectedTab.Name = Angle.Name Then
             ' In VB "=" binds tighter than "And", so this reads RadioButton1.Checked And
             ' (RadioButton8.Checked = True). With Boolean operands, And gives the same result as
             ' requiring both buttons to be checked. And does not short-circuit, so both Checked
@@ -54,7 +54,7 @@ Partial Public Class Form1
 
         ' Area grid, with rows RadioButton215 to RadioButton221 and columns RadioButton211 to
         ' RadioButton222.
-        If TabControl1.SelectedTab.Name = [Area].Name Then
+        If TabControl1.SelectedTab.Name = Area.Name Then
             If RadioButton218.Checked And RadioButton212.Checked = True Then c = 1
             If RadioButton218.Checked And RadioButton214.Checked = True Then c = 0.0015500031D
             If RadioButton218.Checked And RadioButton213.Checked = True Then c = 0.00001076391042D
@@ -104,7 +104,7 @@ Partial Public Class Form1
         End If
 
         ' The literals 92903.04, 645.16 and 144 appear here as well as in the Area grid.
-        If TabControl1.SelectedTab.Name = [CinViscosity].Name Then
+        If TabControl1.SelectedTab.Name = CinViscosity.Name Then
             ' The RadioButton85 and RadioButton87 columns differ by 100 in every row of this grid.
             ' For example, the RadioButton91 row holds 645.16 and 6.4516.
             If RadioButton94.Checked And RadioButton85.Checked = True Then c = 1
@@ -128,7 +128,7 @@ Partial Public Class Form1
         ' In the RadioButton21 column, rows RadioButton12, RadioButton10, RadioButton20 and
         ' RadioButton11 hold 133.5264712, 0.1335264712, 0.0001335264712 and 0.0000001335264712,
         ' each 1000 times smaller than the one before.
-        If TabControl1.SelectedTab.Name = [Density].Name Then
+        If TabControl1.SelectedTab.Name = Density.Name Then
             If RadioButton12.Checked And RadioButton24.Checked = True Then c = 1
             If RadioButton12.Checked And RadioButton13.Checked = True Then c = 1000000
             If RadioButton12.Checked And RadioButton22.Checked = True Then c = 1000
@@ -198,7 +198,7 @@ Partial Public Class Form1
             If RadioButton19.Checked And RadioButton14.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Energy].Name Then
+        If TabControl1.SelectedTab.Name = Energy.Name Then
             If RadioButton32.Checked And RadioButton40.Checked = True Then c = 1
             ' 10550558530 is above the Integer maximum of 2147483647, so without a suffix it is a
             ' Long literal. It still widens to Decimal exactly.
@@ -282,7 +282,7 @@ Partial Public Class Form1
         End If
 
         ' The literals 7.480519481 and 6.228832719 appear in this grid and in the Volume grid.
-        If TabControl1.SelectedTab.Name = [VolFlow].Name Then
+        If TabControl1.SelectedTab.Name = VolFlow.Name Then
             If RadioButton56.Checked And RadioButton48.Checked = True Then c = 1
             If RadioButton56.Checked And RadioButton46.Checked = True Then c = 7.480519481D
             If RadioButton56.Checked And RadioButton47.Checked = True Then c = 6.228832719D
@@ -315,7 +315,7 @@ Partial Public Class Form1
         End If
 
         ' Volume grid, with eight columns per row, from RadioButton50 through RadioButton66.
-        If TabControl1.SelectedTab.Name = [Volume].Name Then
+        If TabControl1.SelectedTab.Name = Volume.Name Then
             If RadioButton60.Checked And RadioButton50.Checked = True Then c = 1
             If RadioButton60.Checked And RadioButton43.Checked = True Then c = 5.61458D
             If RadioButton60.Checked And RadioButton49.Checked = True Then c = 42
@@ -390,7 +390,7 @@ Partial Public Class Form1
         ' Rows RadioButton72, RadioButton71 and RadioButton75 hold identical values. Columns
         ' RadioButton70, RadioButton67 and RadioButton79 also hold identical values in every row.
         ' Editing one line leaves its duplicates as they are.
-        If TabControl1.SelectedTab.Name = [DynViscosity].Name Then
+        If TabControl1.SelectedTab.Name = DynViscosity.Name Then
             If RadioButton74.Checked And RadioButton68.Checked = True Then c = 1
             If RadioButton74.Checked And RadioButton70.Checked = True Then c = 0.001D
             If RadioButton74.Checked And RadioButton69.Checked = True Then c = 0.00067196894965877D
@@ -446,7 +446,7 @@ Partial Public Class Form1
 
         ' The RadioButton78 and RadioButton210 lines appear in different orders across rows. With
         ' one checked pair only one line matches, so the order has no effect.
-        If TabControl1.SelectedTab.Name = [ThConduct].Name Then
+        If TabControl1.SelectedTab.Name = ThConduct.Name Then
             If RadioButton96.Checked And RadioButton82.Checked = True Then c = 1
             ' 12 here pairs with 0.083333333333 on the RadioButton90 to RadioButton82 line.
             If RadioButton96.Checked And RadioButton88.Checked = True Then c = 12
@@ -477,7 +477,7 @@ Partial Public Class Form1
 
         ' Rows RadioButton112 and RadioButton105 are identical, and columns RadioButton104 and
         ' RadioButton97 match in every row.
-        If TabControl1.SelectedTab.Name = [SurfaceTension].Name Then
+        If TabControl1.SelectedTab.Name = SurfaceTension.Name Then
             If RadioButton112.Checked And RadioButton104.Checked = True Then c = 1
             If RadioButton112.Checked And RadioButton97.Checked = True Then c = 1
             If RadioButton112.Checked And RadioButton102.Checked = True Then c = 0.01D
@@ -535,7 +535,7 @@ Partial Public Class Form1
         ' Rows RadioButton126 and RadioButton119 are identical, as are rows RadioButton124 and
         ' RadioButton122. Columns RadioButton118 and RadioButton98 match in every row, and so do
         ' columns RadioButton116 and RadioButton114.
-        If TabControl1.SelectedTab.Name = [HeatTransferCoeff].Name Then
+        If TabControl1.SelectedTab.Name = HeatTransferCoeff.Name Then
             If RadioButton126.Checked And RadioButton118.Checked = True Then c = 1
             If RadioButton126.Checked And RadioButton98.Checked = True Then c = 1
             If RadioButton126.Checked And RadioButton116.Checked = True Then c = 5.678263398D
@@ -574,7 +574,7 @@ Partial Public Class Form1
             If RadioButton122.Checked And RadioButton114.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Lenght].Name Then
+        If TabControl1.SelectedTab.Name = Lenght.Name Then
             If RadioButton138.Checked And RadioButton130.Checked = True Then c = 1
             If RadioButton138.Checked And RadioButton106.Checked = True Then c = 12
             If RadioButton138.Checked And RadioButton128.Checked = True Then c = 0.3048D
@@ -616,7 +616,7 @@ Partial Public Class Form1
             If RadioButton134.Checked And RadioButton121.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Mass].Name Then
+        If TabControl1.SelectedTab.Name = Mass.Name Then
             If RadioButton133.Checked And RadioButton140.Checked = True Then c = 1
             If RadioButton133.Checked And RadioButton142.Checked = True Then c = 0.0002D
             If RadioButton133.Checked And RadioButton141.Checked = True Then c = 0.0070547923899D
@@ -639,7 +639,7 @@ Partial Public Class Form1
             If RadioButton113.Checked And RadioButton139.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Power].Name Then
+        If TabControl1.SelectedTab.Name = Power.Name Then
             If RadioButton146.Checked And RadioButton148.Checked = True Then c = 1
             If RadioButton146.Checked And RadioButton150.Checked = True Then c = 0.00039846573532D
             If RadioButton146.Checked And RadioButton149.Checked = True Then c = 0.29307107017D
@@ -681,7 +681,7 @@ Partial Public Class Form1
             If RadioButton153.Checked And RadioButton154.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Pressure].Name Then
+        If TabControl1.SelectedTab.Name = Pressure.Name Then
             If RadioButton162.Checked And RadioButton170.Checked = True Then c = 1
             If RadioButton162.Checked And RadioButton163.Checked = True Then c = 1.01325D
             If RadioButton162.Checked And RadioButton168.Checked = True Then c = 407.18935862D
@@ -791,7 +791,7 @@ Partial Public Class Form1
 
         ' Rows RadioButton180 and RadioButton177 are identical, and columns RadioButton184 and
         ' RadioButton183 match in every row.
-        If TabControl1.SelectedTab.Name = [SpecificHeat].Name Then
+        If TabControl1.SelectedTab.Name = SpecificHeat.Name Then
             If RadioButton180.Checked And RadioButton184.Checked = True Then c = 1
             If RadioButton180.Checked And RadioButton186.Checked = True Then c = 1.8D
             If RadioButton180.Checked And RadioButton183.Checked = True Then c = 1
@@ -813,7 +813,7 @@ Partial Public Class Form1
             If RadioButton176.Checked And RadioButton182.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Force].Name Then
+        If TabControl1.SelectedTab.Name = Force.Name Then
             If RadioButton185.Checked And RadioButton190.Checked = True Then c = 1
             If RadioButton185.Checked And RadioButton189.Checked = True Then c = 0.00101971621298D
             If RadioButton185.Checked And RadioButton188.Checked = True Then c = 0.01D
@@ -834,7 +834,7 @@ Partial Public Class Form1
             If RadioButton175.Checked And RadioButton187.Checked = True Then c = 1
         End If
 
-        If TabControl1.SelectedTab.Name = [Speed].Name Then
+        If TabControl1.SelectedTab.Name = Speed.Name Then
             If RadioButton194.Checked And RadioButton198.Checked = True Then c = 1
             If RadioButton194.Checked And RadioButton197.Checked = True Then c = 1.09728D
             If RadioButton194.Checked And RadioButton196.Checked = True Then c = 0.592483801295896D
@@ -869,7 +869,7 @@ Partial Public Class Form1
         ' condition matched: either no tab Name matched, or no row-and-column pair was checked in
         ' the matching block. The fallback turns that case into 1, so the result looks the same as
         ' a checked pair whose factor is 1.
-        if c=0 then c=1
+        If c = 0 Then c = 1
         ' Because of the fallback just above, the returned value is never 0.
         Return c
 
