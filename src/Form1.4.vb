@@ -1,7 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "ENERGY"
     ''' <summary>
     ''' CheckedChanged is raised when a radio button becomes checked and again when it becomes
     ''' unchecked. Moving the selection from one option to another therefore runs a handler for each
@@ -19,7 +18,7 @@ Partial Public Class Form1
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
     ''' <summary>
-    ''' The body is the same as the handler above, and every energy option shares it. The chosen
+    ''' The body is the same as the handler above, and every ratio option shares it. The chosen
     ''' unit reaches the arithmetic only through constant(), since nothing from sender or e is
     ''' passed on.
     ''' </summary>
@@ -37,7 +36,7 @@ Partial Public Class Form1
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
     ''' <summary>
-    ''' The order of the two statements is the same in every energy handler. A change made to one
+    ''' The order of the two statements is the same in every ratio handler. A change made to one
     ''' handler's order has to be made in all of them, or the boxes will disagree depending on which
     ''' option was picked.
     ''' </summary>
@@ -454,11 +453,6 @@ Partial Public Class Form1
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
-
-#End Region
-
-#Region "TEMPERATURE"
-
     ''' <summary>
     ''' Temperature options call a from/to pair instead of one factor, because a scale with an
     ''' offset cannot be undone by a single division. For example, Celsius to Fahrenheit takes 10 to
@@ -514,8 +508,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' This option sits in the temperature region but uses the ratio path rather than
-    ''' temperatureFROM() and temperatureTO(). A pure ratio always maps 0 to 0 and adds no offset.
+    ''' This ThConduct option sits beside the temperature handlers but uses the ratio path rather
+    ''' than temperatureFROM() and temperatureTO(). A pure ratio always maps 0 to 0 and adds no offset.
     ''' </summary>
     Private Sub RadioButton209_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton209.CheckedChanged
         NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
@@ -531,10 +525,6 @@ Partial Public Class Form1
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
 
-#End Region
-
-#Region "TIME"
-
     ''' <summary>
     ''' A ratio conversion: with FROM at 3 and constant() returning 60, TO becomes 180 and FROM
     ''' becomes 180 / 60 = 3. The range limits on both controls apply, so TO stops at its Maximum
@@ -544,6 +534,4 @@ Partial Public Class Form1
         NumericUpDownTO.Value = bounded(NumericUpDownTO, NumericUpDownFROM.Value, Function() NumericUpDownFROM.Value * constant())
         NumericUpDownFROM.Value = NumericUpDownTO.Value / constant()
     End Sub
-
-#End Region
 End Class
