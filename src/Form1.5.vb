@@ -1,7 +1,3 @@
-Imports System.Math
-Imports System.Data.Common
-Imports System.Runtime
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
